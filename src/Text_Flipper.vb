@@ -1,0 +1,42 @@
+Public Class Text_Flipper
+    Dim X As String = "¿/˙'\‾¡zʎxʍʌnʇsɹbdouɯlʞɾıɥƃɟǝpɔqɐ"
+    Dim V As String = "?\.,/_!zyxwvutsrqponmlkjihgfedcba"
+
+
+
+    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        Dim Original As String = ""
+        Original = TextBox1.Text
+
+        Dim FlipText As String = Nothing
+        For Each currentChar As String In Original
+            Select Case currentChar
+                ' These characters map onto each other in V and X, so the Replace loop would swap
+                ' them twice and restore them. They are swapped here instead.
+                Case "b"
+                    currentChar = "p"
+                Case "p"
+                    currentChar = "b"
+                Case "q"
+                    currentChar = "d"
+                Case "d"
+                    currentChar = "q"
+                Case "u"
+                    currentChar = "n"
+                Case "\"
+                    currentChar = "/"
+                Case Else
+                    ' X and V pair by index and must be the same length. Characters not in V, such
+                    ' as capitals, stay unchanged.
+                    For W As Integer = 0 To X.Length - 1
+                        currentChar = currentChar.Replace(V.ElementAt(W), X.ElementAt(W))
+                    Next
+            End Select
+            FlipText += currentChar
+        Next
+        TextBox2.Text = FlipText
+
+        TextBox2.Text = StrReverse(TextBox2.Text)
+
+    End Sub
+End Class
