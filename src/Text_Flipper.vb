@@ -5,11 +5,8 @@ Public Class Text_Flipper
 
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Dim Original As String = ""
-        Original = TextBox1.Text
-
         Dim FlipText As String = Nothing
-        For Each currentChar As String In Original
+        For Each currentChar As String In TextBox1.Text
             Select Case currentChar
                 ' These characters map onto each other in V and X, so the Replace loop would swap
                 ' them twice and restore them. They are swapped here instead.
