@@ -31,9 +31,7 @@ Public Class Text_Flipper
             End Select
             FlipText += currentChar
         Next
-        TextBox2.Text = FlipText
-
-        TextBox2.Text = StrReverse(TextBox2.Text)
+        TextBox2.Text = StrReverse(FlipText)
 
     End Sub
 End Class
